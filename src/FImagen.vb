@@ -1,0 +1,3 @@
+Public Class FImagen
+
+End Class
