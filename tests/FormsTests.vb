@@ -32,6 +32,18 @@ Public Class FormsTests
         Assert.Equal(PictureBoxSizeMode.StretchImage, Imagen().SizeMode)
     End Sub
 
+    <Fact>
+    Sub Button1ComputesTheDiscountAndTheTotal()
+        Dim f = Formas.Form1
+        f.Show()
+        f.Tcan.Text = "3"
+        f.Tpu.Text = "250.5"
+        f.Tdes.Text = "10"
+        f.Button1.PerformClick()
+        Assert.Equal("75.15", f.Tdescpesos.Text)
+        Assert.Equal("676.35", f.Ttotal.Text)
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
             f.Dispose()
