@@ -52,13 +52,16 @@ Public Class Form2
     End Sub
 
     Private Sub BImprimir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BImprimir.Click
+        PrintDialog1.PrinterSettings = PrintDocument1.PrinterSettings
         PrintDialog1.ShowDialog()
 
-        PrintDialog1.Document = PrintDocument1
         PrintPreviewDialog1.Document = PrintDocument1
 
         PrintPreviewDialog1.ShowDialog()
 
+        ' The preview leaves its own controller on the document (seen under Mono): without this Print()
+        ' only renders another preview and no job reaches the printer.
+        PrintDocument1.PrintController = New StandardPrintController()
         PrintDocument1.Print()
     End Sub
 

@@ -44,6 +44,63 @@ Public Class FormsTests
         Assert.Equal("676.35", f.Ttotal.Text)
     End Sub
 
+    <Fact>
+    Sub EachImprimirPutsOneJobOnThePrinter()
+        Dim f = Formas.Form2
+        f.Show()
+        ' Closes the dialogs as a user would: OK in the print dialog, then the preview.
+        Dim Usuario As New Timer With {.Interval = 300}
+        AddHandler Usuario.Tick,
+            Sub()
+                For Each d As Form In Application.OpenForms.Cast(Of Form).ToArray()
+                    If d Is f.PrintPreviewDialog1 Then
+                        d.Close()
+                    ElseIf d.AcceptButton IsNot Nothing Then
+                        d.AcceptButton.PerformClick()
+                    End If
+                Next
+            End Sub
+        Usuario.Start()
+        For i = 1 To 2
+            Dim Antes = Trabajos()
+            f.BImprimir.PerformClick()
+            Assert.Single(Trabajos().Except(Antes))
+        Next
+        Usuario.Dispose()
+    End Sub
+
+    <Fact>
+    Sub ThePageHoldsTheShownImage58HundredthsOfAnInchWide()
+        Dim f = Formas.Form2
+        f.Show()
+        f.ComboBox1.Text = "D:\Tmp\Media\190x106.jpg"
+        f.BMostrar.PerformClick()
+        Dim Vista As New Printing.PreviewPrintController()
+        f.PrintDocument1.PrintController = Vista
+        f.PrintDocument1.Print()
+        Dim Pagina = CType(Vista.GetPreviewPageInfo()(0).Image, Bitmap)
+        ' The box around the page's coloured pixels, a pixel a hundredth of an inch.
+        Dim Caja = Rectangle.Empty
+        For x = 0 To Pagina.Width - 1
+            For y = 0 To Pagina.Height - 1
+                If Pagina.GetPixel(x, y).GetBrightness() < 0.9 Then
+                    Caja = If(Caja.IsEmpty, New Rectangle(x, y, 1, 1), Rectangle.Union(Caja, New Rectangle(x, y, 1, 1)))
+                End If
+            Next
+        Next
+        Assert.Equal(New Rectangle(0, 5, 58, Int(58 * 106 / 190)), Caja)
+    End Sub
+
+    ''' <summary>
+    ''' The ids of the jobs the stand-in printer holds or has done (CUPS keeps the last 500).
+    ''' </summary>
+    Private Function Trabajos() As String()
+        Dim Consulta = Process.Start(New ProcessStartInfo("lpstat", "-W all -o") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Dim Lista = Consulta.StandardOutput.ReadToEnd()
+        Consulta.WaitForExit()
+        Return Lista.Split({vbLf}, StringSplitOptions.RemoveEmptyEntries).Select(Function(Linea) Linea.Split(" "c)(0)).ToArray()
+    End Function
+
     Public Sub Dispose() Implements IDisposable.Dispose
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
             f.Dispose()
