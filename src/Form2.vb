@@ -32,7 +32,9 @@ Public Class Form2
     ''' printing.
     ''' </summary>
     Private Sub BMostrar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BMostrar.Click, BImprimir.Click
+        Dim Anterior As Image = VentanaImagen.Image
         VentanaImagen.Image = Image.FromFile(ComboBox1.Text)
+        Anterior.Dispose()
 
         If RBStretch.Checked = True Then
             VentanaImagen.SizeMode = PictureBoxSizeMode.StretchImage
@@ -53,7 +55,7 @@ Public Class Form2
 
     Private Sub BImprimir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BImprimir.Click
         PrintDialog1.PrinterSettings = PrintDocument1.PrinterSettings
-        PrintDialog1.ShowDialog()
+        If PrintDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         PrintPreviewDialog1.Document = PrintDocument1
 

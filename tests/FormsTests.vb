@@ -45,10 +45,12 @@ Public Class FormsTests
     End Sub
 
     <Fact>
-    Sub EachImprimirPutsOneJobOnThePrinter()
+    Sub EachImprimirPutsOneJobOnTheChosenPrinterAndCancelPutsNone()
         Dim f = Formas.Form2
         f.Show()
-        ' Closes the dialogs as a user would: OK in the print dialog, then the preview.
+        ' Closes the dialogs as a user would: picks Impresora and OK in the print dialog (Cancel when
+        ' Impresora is Nothing), then closes the preview.
+        Dim Impresora As String = Nothing
         Dim Usuario As New Timer With {.Interval = 300}
         AddHandler Usuario.Tick,
             Sub()
@@ -56,15 +58,17 @@ Public Class FormsTests
                     If d Is f.PrintPreviewDialog1 Then
                         d.Close()
                     ElseIf d.AcceptButton IsNot Nothing Then
-                        d.AcceptButton.PerformClick()
+                        If Impresora IsNot Nothing Then d.Controls(0).Controls.OfType(Of ComboBox)().Single().SelectedItem = Impresora
+                        Call If(Impresora Is Nothing, d.CancelButton, d.AcceptButton).PerformClick()
                     End If
                 Next
             End Sub
         Usuario.Start()
-        For i = 1 To 2
+        For Each Impresora In {"PDF2", "PDF", Nothing}
             Dim Antes = Trabajos()
             f.BImprimir.PerformClick()
-            Assert.Single(Trabajos().Except(Antes))
+            Dim Nuevos = Trabajos().Except(Antes)
+            If Impresora Is Nothing Then Assert.Empty(Nuevos) Else Assert.StartsWith(Impresora & "-", Assert.Single(Nuevos))
         Next
         Usuario.Dispose()
     End Sub
